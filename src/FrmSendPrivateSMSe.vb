@@ -60,8 +60,8 @@ Public Class FrmSendPrivateSMSe
                 If sender.ISDefult = True Then
                     defaultIndex = i
                 End If
+                i = i + 1
             End If
-            i = i + 1
         Next
 
         ' With no active sender the combo stays empty, and any send uses an empty sender name.
@@ -69,8 +69,6 @@ Public Class FrmSendPrivateSMSe
             MsgBox("لا يوجد أسماء مرسلين", MsgBoxStyle.SystemModal Or MsgBoxStyle.MsgBoxRtlReading, "")
         Else
 
-            ' A SelectedIndex beyond the item count throws. That is caught and no sender is
-            ' selected.
             Try
                 cmbSender.SelectedIndex = defaultIndex
             Catch ex As Exception

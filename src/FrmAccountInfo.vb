@@ -1,0 +1,3 @@
+Public Class FrmAccountInfo
+
+End Class

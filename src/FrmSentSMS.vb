@@ -1,0 +1,3 @@
+Public Class FrmSentSMS
+
+End Class
