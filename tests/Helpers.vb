@@ -20,11 +20,13 @@ Friend Class Dialogs
         timer.Start()
     End Sub
 
-    Public ReadOnly Property Done As Boolean
-        Get
-            Return steps.Count = 0
-        End Get
-    End Property
+    Private failure As Exception
+
+    ''' <summary>Fails with the first step that failed, or when a step was never reached.</summary>
+    Public Sub Finish()
+        If failure IsNot Nothing Then Throw New Exception("A dialog step failed", failure)
+        Assert.Equal(0, steps.Count)
+    End Sub
 
     ''' <summary>Answers the next message box and keeps its text.</summary>
     Public Sub Answer(ByVal result As DialogResult)
@@ -40,7 +42,13 @@ Friend Class Dialogs
     Public Sub Act(Of T As Form)(ByVal action As Action(Of T))
         steps.Enqueue(Function(front)
                           If Not TypeOf front Is T Then Return False
-                          front.BeginInvoke(action, front)
+                          front.BeginInvoke(New Action(Sub()
+                                                           Try
+                                                               action(CType(front, T))
+                                                           Catch ex As Exception
+                                                               failure = If(failure, ex)
+                                                           End Try
+                                                       End Sub))
                           Return True
                       End Function)
     End Sub
@@ -115,23 +123,42 @@ Friend Module Helpers
         GetType(FrmLogin).GetField("iactivated", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, True)
     End Sub
 
-    ''' <summary>Signs in through the ribbon's login form with the test account.</summary>
-    Public Sub SignIn(ByVal site As TestSite)
+    ''' <summary>Signs in through the ribbon's login form with a test account.</summary>
+    Public Sub SignIn(ByVal site As TestSite, Optional ByVal user As String = "demo", Optional ByVal password As String = "demo123")
         SMSExcel2010AddIn.My.Settings.API = site.Address
         Using dialogs As New Dialogs()
             dialogs.Answer(DialogResult.OK)
             dialogs.Act(Of FrmLogin)(Sub(f)
                                          PassLicenceGate(f)
-                                         f.TextBoxUserName.Text = "demo"
-                                         f.TextBoxPassword.Text = "demo123"
+                                         f.TextBoxUserName.Text = user
+                                         f.TextBoxPassword.Text = password
                                          f.OK.PerformClick()
                                      End Sub)
             Click(Ribbon.BtnLogin)
-            Assert.True(dialogs.Done)
+            dialogs.Finish()
         End Using
     End Sub
 
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().Last()
+    End Function
+
+    ''' <summary>The send form as the ribbon opens it for the signed-in test account.</summary>
+    Public Function OpenSendForm(ByVal site As TestSite) As FrmSendPrivateSMSe
+        SignIn(site)
+        Click(Ribbon.BtnSendSMS)
+        Return OpenForm(Of FrmSendPrivateSMSe)()
+    End Function
+
+    ''' <summary>Raises a control's protected On... method, as a key press or a click would.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
+    End Sub
+
+    ''' <summary>Whether the control lets the key through.</summary>
+    Public Function Press(ByVal target As Control, ByVal key As Char) As Boolean
+        Dim e As New KeyPressEventArgs(key)
+        Raise(target, "OnKeyPress", e)
+        Return Not e.Handled
     End Function
 End Module

@@ -25,17 +25,12 @@ Public Class StartTests
         Dim column As New NumericColumn()
         Assert.Equal(GetType(TextNumericEditingControl), column.CellTemplate.EditType)
         Using grid As New DataGridView(), editor As New TextNumericEditingControl With {.EditingControlDataGridView = grid}
-            Dim press = Function(key As Char)
-                            Dim e As New KeyPressEventArgs(key)
-                            GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(editor, {e})
-                            Return Not e.Handled
-                        End Function
-            Assert.True(press("7"c))
-            Assert.True(press("."c))
-            Assert.False(press("x"c))
-            Assert.True(press(ChrW(Keys.Back)))
+            Assert.True(Press(editor, "7"c))
+            Assert.True(Press(editor, "."c))
+            Assert.False(Press(editor, "x"c))
+            Assert.True(Press(editor, ChrW(Keys.Back)))
             editor.Text = "7."
-            Assert.False(press("."c))
+            Assert.False(Press(editor, "."c))
         End Using
     End Sub
 End Class
