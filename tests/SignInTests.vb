@@ -20,6 +20,9 @@ Public Class SignInTests
             dialogs.Answer(DialogResult.OK)
             dialogs.Act(Of FrmLogin)(Sub(f)
                                          Assert.Equal(site.Address, f.lblAPI.Text)
+                                         Assert.False(f.pnlUrl.Visible)
+                                         f.Button1.PerformClick()
+                                         Assert.True(f.pnlUrl.Visible)
                                          f.Cancel.PerformClick()
                                      End Sub)
             Click(Ribbon.BtnLogin)
@@ -60,6 +63,7 @@ Public Class SignInTests
             Assert.Equal("اسم العميل : مؤسسة التجربة", Ribbon.lblName.Label)
             Assert.Equal("الرصيد : 50", Ribbon.LblBalance.Label)
             Assert.Equal(7, UserID)
+            Assert.Equal("demo", SMSExcel2010AddIn.My.Settings.R_strUserName)
 
             Using dialogs As New Dialogs()
                 dialogs.Answer(DialogResult.Yes)
