@@ -22,7 +22,6 @@ Partial Class FrmAddSender
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.SuspendLayout()
         Me.dgvSenders = New System.Windows.Forms.DataGridView()
         Me.ColSenderName = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.ColActive = New System.Windows.Forms.DataGridViewCheckBoxColumn()
@@ -58,6 +57,7 @@ Partial Class FrmAddSender
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(420, 260)
+        Me.SuspendLayout()
         Me.Controls.Add(Me.dgvSenders)
         Me.Name = "FrmAddSender"
         Me.RightToLeft = System.Windows.Forms.RightToLeft.Yes

@@ -22,7 +22,6 @@ Partial Class FrmLoading
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.SuspendLayout()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblSend = New System.Windows.Forms.Label()
         '
@@ -45,6 +44,7 @@ Partial Class FrmLoading
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(260, 70)
+        Me.SuspendLayout()
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lblSend)
         Me.Name = "FrmLoading"
