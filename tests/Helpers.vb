@@ -118,7 +118,7 @@ Friend Module Helpers
         CType(button.View, Button).PerformClick()
     End Sub
 
-    ''' <summary>Opens the address form the way the licence gate lets a test: it sets iactivated alone.</summary>
+    ''' <summary>Lets a test past the licence gate: it sets the login form's own iactivated and nothing else.</summary>
     Public Sub PassLicenceGate(ByVal form As FrmLogin)
         GetType(FrmLogin).GetField("iactivated", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(form, True)
     End Sub

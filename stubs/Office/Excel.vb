@@ -104,7 +104,7 @@ Namespace Microsoft.Office.Interop.Excel
                 Next
                 Return block
             End Get
-            ''' Text is taken as Excel takes typed text: a number becomes a Double, "" empties the cell.
+            ' Text is taken as Excel takes typed text: a number becomes a Double, "" empties the cell.
             Set(ByVal value As Object)
                 Dim number As Double
                 If TypeOf value Is String AndAlso Double.TryParse(CStr(value), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, number) Then value = number
