@@ -62,6 +62,9 @@ Public Class SignInTests
             Assert.True(Ribbon.GrpSMS.Visible)
             Assert.Equal("اسم العميل : مؤسسة التجربة", Ribbon.lblName.Label)
             Assert.Equal("الرصيد : 50", Ribbon.LblBalance.Label)
+            Dim onScreen = Function(part As Control) part.RectangleToScreen(part.ClientRectangle)
+            Assert.True(onScreen(Ribbon.GrpData.View).Contains(onScreen(Ribbon.BtnLogout.View)))
+            Assert.True(onScreen(Ribbon.Tab2.View).Contains(onScreen(Ribbon.GrpData.View)))
             Assert.Equal(7, UserID)
             Assert.Equal("demo", SMSExcel2010AddIn.My.Settings.R_strUserName)
 

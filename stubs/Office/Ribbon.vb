@@ -1,6 +1,7 @@
 ' Stand-in for the VSTO ribbon runtime (Microsoft.Office.Tools.Ribbon). Each part draws itself with
-' a Windows Forms control: the ribbon a tab control, a tab a page, a group a titled box, a label a
-' label and a button a button with image and text, so a change of Visible or Label shows at once.
+' a Windows Forms control: the ribbon a tab control, a tab a page, a group a titled box sized to its
+' visible items, a label a label and a button a button with image and text, so a change of Visible
+' or Label shows at once.
 Imports System.ComponentModel
 Imports System.Collections.ObjectModel
 Imports System.Drawing
@@ -104,7 +105,7 @@ Namespace Microsoft.Office.Tools.Ribbon
         End Sub
 
         Friend Shared Function NewPanel(ByVal direction As FlowDirection) As FlowLayoutPanel
-            Return New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .FlowDirection = direction, .WrapContents = False}
+            Return New FlowLayoutPanel With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .FlowDirection = direction, .WrapContents = False}
         End Function
     End Class
 
@@ -128,6 +129,7 @@ Namespace Microsoft.Office.Tools.Ribbon
         Friend Sub New()
             MyBase.New(New GroupBox With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink})
             Dim panel = NewPanel(FlowDirection.LeftToRight)
+            panel.Location = View.DisplayRectangle.Location
             View.Controls.Add(panel)
             Items = New RibbonItems(Of RibbonComponent)(panel)
         End Sub
