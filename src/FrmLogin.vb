@@ -23,7 +23,7 @@ Public Class FrmLogin
 
         My.Settings.BolRememberUser = CheckBox1.Checked
         My.Settings.R_strUserName = strUser
-        My.Settings.R_strPassWord = strPass
+        My.Settings.R_strPassWord = If(CheckBox1.Checked, strPass, "")
         My.Settings.Save()
 
         'set global user variables
@@ -89,7 +89,7 @@ Public Class FrmLogin
             pnlUrl.Visible = True
         Else
             pnlUrl.Visible = False
-            If (txtUrl.Text.ToLower().StartsWith("http://")) = False Then
+            If (txtUrl.Text.ToLower().StartsWith("http://") OrElse txtUrl.Text.ToLower().StartsWith("https://")) = False Then
                 txtUrl.Text = "http://" & txtUrl.Text
             End If
             lblAPI.Text = txtUrl.Text

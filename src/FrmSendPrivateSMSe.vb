@@ -133,6 +133,8 @@ Public Class FrmSendPrivateSMSe
         ReptFrm.TopMost = True
         ReptFrm.Label1.Text = "جارى إرسال الرسائل"
         ' The loop runs on the UI thread, and DoEvents lets the progress form paint between sends.
+        ' The send button stays disabled until the loop ends, so a second click cannot start it again.
+        SaveToolStripButton.Enabled = False
         Application.DoEvents()
 
 
@@ -224,6 +226,7 @@ Public Class FrmSendPrivateSMSe
 
         End If
 
+        SaveToolStripButton.Enabled = True
         ReptFrm.Dispose()
 
     End Sub
@@ -617,6 +620,8 @@ Public Class FrmSendPrivateSMSe
                 Dim oCellNumber As Microsoft.Office.Interop.Excel.Range
                 oCellNumber = Globals.SMS2010AddIn.SelectRng(CmbNumbers.Text & txtFrom.Text, CmbNumbers.Text & txtTo.Text)
                 NumVal = oCellNumber.Value()
+                ' A single cell gives a bare value, not an array.
+                If Not IsArray(NumVal) Then NumVal = New Object() {NumVal}
 
                 ' Empty cells are skipped. A non-numeric cell makes CLng throw, which ends the
                 ' whole insert silently.

@@ -155,6 +155,14 @@ Friend Module Helpers
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, {e})
     End Sub
 
+    ''' <summary>Clicks a tool strip item with the mouse, which a disabled item does not take.</summary>
+    Public Sub MouseClick(ByVal item As ToolStripItem)
+        Dim centre As New MouseEventArgs(MouseButtons.Left, 1, item.Bounds.X + item.Bounds.Width \ 2, item.Bounds.Y + item.Bounds.Height \ 2, 0)
+        Raise(item.Owner, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, centre.X, centre.Y, 0))
+        Raise(item.Owner, "OnMouseDown", centre)
+        Raise(item.Owner, "OnMouseUp", centre)
+    End Sub
+
     ''' <summary>Whether the control lets the key through.</summary>
     Public Function Press(ByVal target As Control, ByVal key As Char) As Boolean
         Dim e As New KeyPressEventArgs(key)

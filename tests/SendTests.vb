@@ -6,6 +6,13 @@ Public Class SendTests
             form.txtFrom.Text = "4"
             form.txtTo.Text = "1"
             form.MsgTextBox.Text = "مرحبا [B]"
+            Dim clickAgain = True
+            AddHandler form.dgvReport.RowsAdded, Sub()
+                                                     If clickAgain Then
+                                                         clickAgain = False
+                                                         MouseClick(form.SaveToolStripButton)
+                                                     End If
+                                                 End Sub
             form.SaveToolStripButton.PerformClick()
 
             Dim rows = form.dgvReport.Rows.Cast(Of DataGridViewRow)()
@@ -16,6 +23,7 @@ Public Class SendTests
             Assert.All(sent, Sub(fields) Assert.Equal("Shop2", fields(2)))
             Assert.EndsWith("47", Ribbon.LblBalance.Label)
             Assert.True(form.Panel1.Visible)
+            Assert.True(form.SaveToolStripButton.Enabled)
         End Using
     End Sub
 
@@ -106,6 +114,10 @@ Public Class SendTests
             Assert.True(Press(form.txtFrom, "5"c))
             Assert.False(Press(form.txtFrom, "a"c))
             Assert.False(Press(form.txtTo, "-"c))
+            form.txtFrom.Text = "2"
+            form.txtTo.Text = "2"
+            Raise(form.BtnInsert, "OnClick", EventArgs.Empty)
+            Assert.Equal("966500000002", form.MsgTextBox.Text)
             form.MsgTextBox.Text = "مرحبا"
             form.ToolStripButton3.PerformClick()
             Assert.Equal("", form.MsgTextBox.Text)
