@@ -18,7 +18,7 @@ Public Class NumericColumn
         End Get
         Set(ByVal value As DataGridViewCell)
             If value IsNot Nothing AndAlso _
-             Not value.[GetType]().IsAssignableFrom(GetType(NumericTextCell)) Then
+             Not GetType(NumericTextCell).IsAssignableFrom(value.[GetType]()) Then
                 Throw New InvalidCastException("Must be a Number")
             End If
             MyBase.CellTemplate = value
@@ -147,9 +147,9 @@ Friend Class TextNumericEditingControl
     ''' </summary>
     Public Function EditingControlWantsInputKey(ByVal key As Keys, ByVal dataGridViewWantsInputKey As Boolean) As Boolean Implements IDataGridViewEditingControl.EditingControlWantsInputKey
         ' Masking drops modifier bits, so the keypad Decimal key with Shift or Ctrl still matches;
-        ' all other keys are left to the grid.
+        ' the caret keys move inside the text, and all other keys are left to the grid.
         Select Case (key And Keys.KeyCode)
-            Case Keys.Decimal
+            Case Keys.Decimal, Keys.Left, Keys.Right, Keys.Home, Keys.End
                 Return True
         End Select
         Return False

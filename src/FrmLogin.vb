@@ -17,6 +17,7 @@ Public Class FrmLogin
         Dim ivaliduser As Boolean = SMSManager.Functions.CheckUser()
         If ivaliduser = False Then
             Me.Cursor = Cursors.Default
+            PicLoading.Visible = False
             MsgBox("بيانات الدخول غير صحيحة")
             Exit Sub
         End If

@@ -106,7 +106,7 @@ Public Class FrmSendPrivateSMSe
         Dim Fnum As Integer = 0
         Dim Lnum As Integer = 0
         Try
-            ' Both row fields are required, otherwise nothing is sent.
+            ' Both row fields are required and must convert to row numbers, otherwise nothing is sent.
             If txtTo.Text.Length > 0 And txtFrom.Text.Length > 0 Then
                 Fnum = CInt(txtFrom.Text)
                 Lnum = CInt(txtTo.Text)
@@ -121,6 +121,7 @@ Public Class FrmSendPrivateSMSe
                 Exit Sub
             End If
         Catch ex As Exception
+            Exit Sub
         End Try
 
         ' The count is inclusive, so rows 5 to 9 give 5 messages.
@@ -660,6 +661,7 @@ Public Class FrmSendPrivateSMSe
     End Sub
 
     Private Sub lstletters_DoubleClick(sender As Object, e As EventArgs) Handles lstletters.DoubleClick
+        If lstletters.SelectedItem Is Nothing Then Exit Sub
         ' Items carry a leading space, so Trim is needed to produce "[B]", the form the send loop
         ' searches for.
         MsgTextBox.Text = MsgTextBox.Text & " " & "[" & lstletters.SelectedItem.ToString.Trim & "]" & " "

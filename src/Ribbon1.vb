@@ -21,6 +21,7 @@ Public Class Ribbon1
             GrpSMS.Visible = True
             FrmLogin.Close()
         End If
+        FrmLogin.Dispose()
     End Sub
 
     Private Sub BtnLogout_Click(ByVal sender As System.Object, ByVal e As RibbonControlEventArgs) Handles BtnLogout.Click
