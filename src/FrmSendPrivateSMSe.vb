@@ -48,8 +48,7 @@ Public Class FrmSendPrivateSMSe
         Dim i As Integer
         Dim defaultIndex As Integer
 
-        Dim SendersList As New List(Of SMSManager.Sender)
-        SendersList = SMSManager.Senders.GetSenders("xml")
+        Dim SendersList As List(Of SMSManager.Sender) = SMSManager.Senders.GetSenders("xml")
         defaultIndex = 0
         i = 0
         For Each sender As SMSManager.Sender In SendersList
@@ -217,8 +216,7 @@ Public Class FrmSendPrivateSMSe
             Next
 
             ' The balance is read once, after the whole range has been sent.
-            Dim smsBalace As Decimal = SMSManager.Functions.GetBalance()
-            Globals.Ribbons.Ribbon1.LblBalance.Label = smsBalace.ToString
+            Globals.Ribbons.Ribbon1.LblBalance.Label = SMSManager.Functions.GetBalance().ToString
             Panel1.Visible = True
             Panel1.Refresh()
             BtnStopSending.Refresh()
@@ -232,14 +230,11 @@ Public Class FrmSendPrivateSMSe
 
     End Sub
     Private Function BeginSend(ByVal strTosend As String, ByVal GroupNum As Integer, ByVal SMStext As String) As String
-        Dim strStatus As String
         Dim strVersion As String
         strVersion = "Version: " & My.Settings.CurrentVersion
         ' The returned string is shown verbatim as the row's status in the report. The sender is
         ' whatever name the combo shows.
-        strStatus = SMSManager.SMS.Send("SMS For Excell 2010", strVersion, strTosend, cmbSender.Text, SMStext, "true", "", "", "")
-
-        Return strStatus
+        Return SMSManager.SMS.Send("SMS For Excell 2010", strVersion, strTosend, cmbSender.Text, SMStext, "true", "", "", "")
     End Function
 
     ''' <summary>
@@ -300,8 +295,7 @@ Public Class FrmSendPrivateSMSe
             strNumbers = strNumbers.Replace(vbCrLf, ",")
         End If
 
-        Dim len As Integer = strNumbers.Length
-        Dim ArrNumbers As String = Filter(strNumbers)
+        Filter(strNumbers)
 
         If chkRemoveRepeated.Checked = True Then
 
@@ -406,8 +400,8 @@ Public Class FrmSendPrivateSMSe
         ' Six parts is the top band Count sets. From there typing stops at 454 characters in
         ' Arabic mode and 938 otherwise. Backspace always passes.
         If Val(lblmsgNumber.Text) = 6 Then
-            If e.KeyChar <> ChrW(8) Then 'backspace
-                Dim x As Integer = Val(MsgTextBox.Text.Length)
+            If e.KeyChar <> ChrW(Keys.Back) Then
+                Dim x As Integer = MsgTextBox.Text.Length
                 If Radioarabic.Checked = True Then
                     If x >= 454 Then
                         Try
@@ -423,7 +417,7 @@ Public Class FrmSendPrivateSMSe
                     ' At the limit in non-Arabic mode only ASCII letters, digits, space and
                     ' backspace are accepted.
                     Select Case e.KeyChar
-                        Case "A"c To "Z"c, ChrW(8), " "c, "a"c To "z"c, "0"c To "9"c
+                        Case "A"c To "Z"c, ChrW(Keys.Back), " "c, "a"c To "z"c, "0"c To "9"c
                         Case Else
                             e.Handled = True
                     End Select
@@ -443,7 +437,7 @@ Public Class FrmSendPrivateSMSe
 
             If Radioarabic.Checked = False Then
                 Select Case e.KeyChar
-                    Case "A"c To "Z"c, ChrW(8), " "c, "a"c To "z"c, "0"c To "9"c
+                    Case "A"c To "Z"c, ChrW(Keys.Back), " "c, "a"c To "z"c, "0"c To "9"c
                         e.Handled = False
 
                     Case Else
@@ -501,11 +495,10 @@ Public Class FrmSendPrivateSMSe
     ''' last shown stays.
     ''' </summary>
     Private Sub Count()
-        Dim x As Integer = Val(MsgTextBox.Text.Length)
         If Radioarabic.Checked = True Then
 
             Try
-                lblCharacter.Text = Val(MsgTextBox.Text.Length)
+                lblCharacter.Text = MsgTextBox.Text.Length
 
                 If MsgTextBox.Text.Length <= 70 Then
                     lblmsgNumber.Text = 1
@@ -531,7 +524,7 @@ Public Class FrmSendPrivateSMSe
             End Try
         ElseIf RadioEnd.Checked = True Then
             Try
-                lblCharacter.Text = Val(MsgTextBox.Text.Length)
+                lblCharacter.Text = MsgTextBox.Text.Length
 
                 If MsgTextBox.Text.Length <= 160 Then
                     lblmsgNumber.Text = 1
@@ -647,7 +640,7 @@ Public Class FrmSendPrivateSMSe
 
     Private Sub txtTo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtTo.KeyPress
         ' Only codes 48 to 57 (digits) and 8 (backspace) pass.
-        Dim asciiCode As Short = CStr(Asc(e.KeyChar))
+        Dim asciiCode As Short = Asc(e.KeyChar)
 
         Select Case asciiCode
             Case 48 To 57 : e.Handled = False
@@ -671,7 +664,7 @@ Public Class FrmSendPrivateSMSe
     End Sub
 
     Private Sub txtFrom_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtFrom.KeyPress
-        Dim asciiCode As Short = CStr(Asc(e.KeyChar))
+        Dim asciiCode As Short = Asc(e.KeyChar)
 
         Select Case asciiCode
             Case 48 To 57 : e.Handled = False
