@@ -10,7 +10,7 @@ Public Class FrmSendPrivateSMSe
     Dim lstNumbers As New List(Of ClassSMS)
     Dim ArrNumbersToSend As New ArrayList
 
-    Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs) Handles RdSendLater.CheckedChanged
+    Private Sub RdSendLater_CheckedChanged(sender As Object, e As EventArgs) Handles RdSendLater.CheckedChanged
         GroupBox6.Enabled = RdSendLater.Checked
         ' The time picker restarts at the current time whenever the option changes.
         DtTime.Value = DateTime.Now
@@ -23,7 +23,7 @@ Public Class FrmSendPrivateSMSe
 
     End Sub
 
-    Private Sub FrmSendSMS_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub FrmSendPrivateSMSe_Load(sender As Object, e As EventArgs) Handles Me.Load
         Isloading = True
 
         LoadFavorit()
@@ -35,7 +35,7 @@ Public Class FrmSendPrivateSMSe
         Me.Refresh()
         Isloading = False
         If Me.InvokeRequired Then
-            Me.Invoke(New EventHandler(AddressOf FrmSendSMS_Load), New Object() {sender, e})
+            Me.Invoke(New EventHandler(AddressOf FrmSendPrivateSMSe_Load), New Object() {sender, e})
         Else
         End If
 
@@ -99,7 +99,7 @@ Public Class FrmSendPrivateSMSe
 
 
         Dim lastcolumn As Integer
-        lastcolumn = Globals.SMS2010AddIn.GetLatColumn
+        lastcolumn = Globals.SMS2010AddIn.GetLastColumn
         lstNumbers.Clear()
         Dim Numbers As String = ""
         Dim Fnum As Integer = 0
@@ -460,7 +460,7 @@ Public Class FrmSendPrivateSMSe
         End Select
     End Sub
 
-    Private Sub txtMSG_TextChanged(sender As Object, e As EventArgs) Handles MsgTextBox.TextChanged
+    Private Sub MsgTextBox_TextChanged(sender As Object, e As EventArgs) Handles MsgTextBox.TextChanged
 
 
         ' Remove throws when the text is shorter than the limit, and that is swallowed, so text is

@@ -21,7 +21,7 @@ Public Class SMS2010AddIn
     ''' <summary>
     ''' Number of the last used column of the active sheet; 3 when C is the last one.
     ''' </summary>
-    Public Function GetLatColumn() As Integer
+    Public Function GetLastColumn() As Integer
         Dim used As Excel.Range = Application.ActiveSheet.UsedRange
         Return used.Column + used.Columns.Count - 1
     End Function
@@ -30,7 +30,7 @@ Public Class SMS2010AddIn
     ''' Letter of the first free column after the used ones.
     ''' </summary>
     Public Function GetNextColumnName() As String
-        Return GetLetter(GetLatColumn() + 1)
+        Return GetLetter(GetLastColumn() + 1)
     End Function
 
     Public Function SelectRng(ByVal FromCell As String, ByVal ToCell As String) As Excel.Range

@@ -11,20 +11,20 @@ Module MdlMain
     ''' Index is 1-based; 1 gives "A", 28 gives "AB".
     ''' </summary>
     Function GetLetter(ByVal Index As Integer) As String
-        Dim Remind As Integer
+        Dim Remainder As Integer
 
         Select Case Index
             Case Is <= 26
                 Return Chr(Index + 64)
             Case Else
-                Remind = Index Mod 26
+                Remainder = Index Mod 26
                 Index = Index \ 26
                 ' Multiples of 26 end in Z: 52 gives "AZ", not "B@".
-                If Remind = 0 Then
-                    Remind = 26
+                If Remainder = 0 Then
+                    Remainder = 26
                     Index -= 1
                 End If
-                Return Chr(64 + Index) & Chr(64 + Remind)
+                Return Chr(64 + Index) & Chr(64 + Remainder)
         End Select
     End Function
 

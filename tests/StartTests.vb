@@ -15,7 +15,7 @@ Public Class StartTests
     <Fact>
     Public Sub TheAddInFindsTheSheetsLastAndNextColumn()
         Using window = StartExcel()
-            Assert.Equal(3, Globals.SMS2010AddIn.GetLatColumn())
+            Assert.Equal(3, Globals.SMS2010AddIn.GetLastColumn())
             Assert.Equal("D", Globals.SMS2010AddIn.GetNextColumnName())
         End Using
     End Sub
