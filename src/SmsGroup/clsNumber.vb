@@ -4,7 +4,7 @@ Public Class clsNumber
     Friend Shared Sub false_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         e.Handled = False
     End Sub
-    Friend Shared Function Function_WriteNumberAndDecimal(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Friend Shared Sub WriteNumberAndDecimal(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         'check if press . just entry one
         If e.KeyChar = "." Then
             'get length of data in textbox
@@ -22,16 +22,16 @@ Public Class clsNumber
             'block any key that is not a number or .
             If e.KeyChar = "." Then
                 ' Keeps the dot check's result: the first dot passes and later ones are blocked.
-                Exit Function
+                Exit Sub
             ElseIf (e.KeyChar < "0") Or (e.KeyChar > "9") Then
                 e.Handled = True
             End If
         End If
-    End Function
+    End Sub
     ''' <summary>
     ''' Accepts digits and backspace only; unlike the decimal filter, dots are blocked.
     ''' </summary>
-    Friend Shared Sub Function_WriteNumberOnly(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Friend Shared Sub WriteNumberOnly(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If e.KeyChar <> ChrW(Keys.Back) Then
             If (e.KeyChar < "0") Or (e.KeyChar > "9") Then
                 e.Handled = True
